@@ -1,0 +1,4 @@
+Partial Class fSeiryoku
+    Inherits System.Windows.Forms.Form
+
+End Class
