@@ -1,4 +1,0 @@
-Partial Class fSeiryoku
-    Inherits System.Windows.Forms.Form
-
-End Class
