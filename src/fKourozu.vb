@@ -117,6 +117,14 @@ Friend Class fKourozu
     End Sub
 
 
+    Private Sub Item_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Item.MouseDown
+        ' Keeps the grab point so the marker moves with the cursor, not by its corner.
+        If Item.Enabled Then
+            p = e.Location
+            Item.Tag = 1
+        End If
+    End Sub
+
     Private Sub Item_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Item.MouseMove
         ' The marker moves only while Tag is 1. MouseUp sets it back to 0.
         If Item.Tag = 1 Then
