@@ -498,8 +498,9 @@ Class cLs12
 		End If
 	End Sub
 	''' <summary>
-	''' Reads zero bits up to the first one bit (n bits in all), then adds the next n bits. The
-	''' result is 1 to 2^n. For example, bits 01 then 10 give 1 + 2 = 3.
+	''' Reads one bits up to the first zero bit (n bits in all), whose value is 2^n - 2, then adds
+	''' the next n bits. The result is 2^n - 2 to 2^(n+1) - 3, so 0-1, 2-5, 6-13 and so on. For
+	''' example, bits 10 then 11 give 2 + 3 = 5.
 	''' </summary>
 	Public Function getcode() As Integer
 		Dim onebit As Integer
@@ -510,7 +511,7 @@ Class cLs12
 			code *= 2
 			code += onebit
 			length += 1
-		Loop While onebit = 0
+		Loop While onebit = 1
 		code += getbit(length)
 		Return code
 	End Function
