@@ -67,6 +67,8 @@ Friend Class fMachi
             Item.Location = New Point(.经度偏移 + 7, .纬度偏移 + 7)
             Lab_Houi.Text = "出港方位 " & .出港方位s
         End With
+        ' A port always has a position, so its marker can always be moved.
+        fKourozu.Item.Enabled = True
         fKourozu.setitempos()
 
         Tag = 0
