@@ -95,7 +95,7 @@ Public Module GameFolder
             ms.Position = r + &H46
             bw.Write(CByte(m Mod 2))                     ' 开放
             ms.Position = r + &H48
-            bw.Write(CByte((m * 37) Mod 256))            ' building flags
+            bw.Write(CByte((m * 53) Mod 256))            ' building flags
             bw.Write(CByte(m Mod 16))                    ' 旅馆 and ruin flags
             ms.Position = r + &H4C
             bw.Write(CByte(m Mod 25)) : bw.Write(CByte(40 + w))
