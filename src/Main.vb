@@ -689,6 +689,7 @@ Friend Class Main
     ''' </summary>
     Sub setgrp()
         With ListView
+            .BeginUpdate()
             .Groups.Clear()
 
             Select Case view
@@ -840,6 +841,7 @@ Friend Class Main
                     Next lvi
 
             End Select
+            .EndUpdate()
 
             ' Regrouping can move the selected row, so it is scrolled back into view.
             If .SelectedItems.Count > 0 Then .SelectedItems(0).EnsureVisible()

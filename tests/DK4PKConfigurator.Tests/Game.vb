@@ -32,6 +32,8 @@ Module Game
             Work.Add(Sub()
                          Try
                              If Not Started Then
+                                 ' The program turns visual styles on before its first form; Mono's ListView draws groups only then.
+                                 Application.EnableVisualStyles()
                                  GameFolder.GameFolder.Make(Folder)
                                  File.WriteAllText(Path.Combine(DK4PK_Configurator.My.MyProject.Application.Info.DirectoryPath, "gamepath.txt"), Folder)
                                  Main.Show()
@@ -71,7 +73,8 @@ Module Game
     Function SelectRow(ByVal id As Integer) As ListViewItem
         Dim it As ListViewItem = Main.ListView.Items(id.ToString)
         it.Selected = True
-        it.Focused = True
+        ' As a user's click does; under visual styles Mono moves FocusedItem elsewhere when Focused is set on a grouped list.
+        Main.ListView.FocusedItem = it
         Return it
     End Function
 

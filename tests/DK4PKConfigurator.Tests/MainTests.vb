@@ -75,6 +75,8 @@ Public Class MainTests
                                                                                   End Sub)
                      Assert.Same(about, shown)
                      Assert.False(about.Visible)
+                     ' The dialog ends cleanly, so the main window takes clicks again.
+                     Assert.True(Game.Main().Enabled)
                  End Sub)
     End Sub
 
