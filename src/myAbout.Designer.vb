@@ -70,6 +70,7 @@ Partial Class myAbout
         '
         'But_OK
         '
+        Me.But_OK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.But_OK.Location = New System.Drawing.Point(148, 64)
         Me.But_OK.Name = "But_OK"
         Me.But_OK.Size = New System.Drawing.Size(48, 23)
