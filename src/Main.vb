@@ -188,10 +188,9 @@ Friend Class Main
                     .OverwritePrompt = False
                     If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                         File.WriteAllBytes(.FileName, world_b)
+                        MsgBox("保存完毕！")
                     End If
                 End With
-
-                MsgBox("保存完毕！")
         End Select
 
     End Sub

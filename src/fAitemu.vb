@@ -48,13 +48,13 @@ Friend Class fAitemu
             Chk_Youjou.Checked = CBool(.海上)
             setenable()
             Num_Nedan.Value = .价格
-            Cbo_Uriba.SelectedIndex = .卖场
+            Cbo_Uriba.SelectedIndex = If(.卖场 = 98, 97, .卖场)
             Cbo_Yakushoku.SelectedIndex = .相关职务
             Dom_Ginou.SelectedIndex = .对应技能
             Num_Kouka.Value = .效果值
             Chk_Toujou.Checked = CBool(.登场)
             Chk_Ryoukai.Checked = CBool(.情报入手)
-            Cbo_Umi.SelectedIndex = .海域
+            Cbo_Umi.SelectedIndex = If(.海域 = 8, 7, .海域)
 
             Txt_Ido.Text = .纬度s
             Txt_Keido.Text = .经度s
@@ -71,7 +71,10 @@ Friend Class fAitemu
             Dim g As Graphics = Graphics.FromImage(bmp)
             g.InterpolationMode = InterpolationMode.HighQualityBicubic
             g.DrawImage(bAitemu(.图片).bmp, New Rectangle(New Point(0, 0), New Size(42, 42)))
+            g.Dispose()
+            Dim old As Image = Pic_Aitemu.Image
             Pic_Aitemu.Image = bmp
+            If old IsNot Nothing Then old.Dispose()
         End With
     End Sub
     ''' <summary>

@@ -45,7 +45,7 @@ Friend Class fKantai
 
         With tmpKantai
             Cbo_Kantai.SelectedIndex = .id
-            Cbo_Teitoku.SelectedIndex = .提督
+            Cbo_Teitoku.SelectedIndex = If(.提督 = 236, 235, .提督)
             Call setbmp()
             Cbo_Seiryoku.SelectedIndex = .势力
             Chk_Youjou.Checked = CBool(.出海)
@@ -57,7 +57,7 @@ Friend Class fKantai
             Cbo_Sanbankan.SelectedIndex = .三号舰
             Cbo_Yobankan.SelectedIndex = .四号舰
             Cbo_Gobankan.SelectedIndex = .五号舰
-            Cbo_Honkyochi.SelectedIndex = .根据地
+            Cbo_Honkyochi.SelectedIndex = If(.根据地 = 98, 97, .根据地)
 
             ' The fleet's own coordinates are used when it is at sea or its home port is 98.
             ' Otherwise the home port's coordinates from iMachi are shown.
@@ -102,7 +102,10 @@ Friend Class fKantai
             ' The 80x96 crop is scaled down into the 56x66 bitmap, about 0.7 on each side.
             Dim rectSrc As New Rectangle(offset, New Size(80, 96))
             ddg.DrawImage(bKoukaishi(iKoukaishi(.提督).头像).bmp, rectDest, rectSrc, GraphicsUnit.Pixel)
+            ddg.Dispose()
+            Dim old As Image = Pic_Teitoku.Image
             Pic_Teitoku.Image = bmp
+            If old IsNot Nothing Then old.Dispose()
         End With
     End Sub
 

@@ -41,7 +41,7 @@ Public Class fKoukaishi
 
         With tmpKoukaishi
             Cbo_Koukaishi.SelectedIndex = s
-            Cbo_Seiryoku.SelectedIndex = .势力
+            Cbo_Seiryoku.SelectedIndex = If(.势力 = 26, 25, .势力)
             Dom_Tantou.SelectedIndex = .担当
 
             Num_Kao.Value = .头像
@@ -121,9 +121,11 @@ Public Class fKoukaishi
                 ' An 80×96 region of the source is scaled down into the 56×66 bitmap.
                 Dim sRect As New Rectangle(Dp, New Size(80, 96))
                 .DrawImage(bKoukaishi(tmpKoukaishi.头像).bmp, dRect, sRect, GraphicsUnit.Pixel)
-
+                .Dispose()
             End With
+            Dim old As Image = Pic_Kao.Image
             Pic_Kao.Image = pImage
+            If old IsNot Nothing Then old.Dispose()
         End With
     End Sub
     Private Sub Num_Reberu_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Num_Reberu1.ValueChanged, Num_Reberu2.ValueChanged

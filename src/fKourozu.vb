@@ -82,6 +82,7 @@ Friend Class fKourozu
                 ' The label in the top-left corner shows latitude followed by longitude.
                 .DrawString(str_temp, Me.Font, Brushes.Black, 0, 0)
                 .Dispose()
+                pen.Dispose()
             End With
         End With
     End Sub
@@ -155,6 +156,7 @@ Friend Class fKourozu
                 .DrawRectangle(pen, itempos_x - 8, itempos_y - 8, 16, 16)
                 .DrawString(str_temp, Me.Font, Brushes.Black, 0, 0)
                 .Dispose()
+                pen.Dispose()
             End With
         End If
     End Sub

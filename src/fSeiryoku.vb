@@ -57,11 +57,11 @@ Partial Friend Class fSeiryoku
         With tmpSeiryoku
             ' 初始化颜色动态图标
             Me.Cbo_Seiryoku.SelectedIndex = .id
-            Me.Cbo_Sousui.SelectedIndex = .总司令
+            Me.Cbo_Sousui.SelectedIndex = If(.总司令 = 236, 235, .总司令)
             ' Called directly because the Cbo_Sousui handler is muted while Tag is 1. It reads
             ' tmpSeiryoku, not the combo.
             setbmp()
-            Me.Cbo_Honkyochi.SelectedIndex = .根据地
+            Me.Cbo_Honkyochi.SelectedIndex = If(.根据地 = 98, 97, .根据地)
             Me.Num_Kinka.Value = .金币
             Me.Cbo_Oyaseiryoku.SelectedIndex = .头领势力
             Me.Num_Koukaishi.Value = .航海士
@@ -138,7 +138,10 @@ Partial Friend Class fSeiryoku
             End Select
             Dim r2 As New Rectangle(p2, New Size(80, 96))
             .DrawImage(bKoukaishi(iKoukaishi(tmpSeiryoku.总司令).头像).bmp, r1, r2, GraphicsUnit.Pixel)
+            .Dispose()
+            Dim old As Image = Me.Pic_Sousui.Image
             Me.Pic_Sousui.Image = tmp
+            If old IsNot Nothing Then old.Dispose()
         End With
     End Sub
 #End Region

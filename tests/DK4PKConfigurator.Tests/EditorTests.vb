@@ -38,6 +38,11 @@ Public Class EditorTests
                      Assert.Equal(CStr(iKoukaishi(10).生命力), row.SubItems(14).Text)
                      Game.Main().Save_0.PerformClick()
                      Assert.Equal(iKoukaishi(10).v, Game.Record(0, 21176 + 10 * 40, 40))
+                     ' An entry stored as another value loads back into the entry it came from.
+                     f.Cbo_Seiryoku.SelectedIndex = 25
+                     f.Func_Apply.PerformClick()
+                     f.Func_Undo.PerformClick()
+                     Assert.Equal(25, f.Cbo_Seiryoku.SelectedIndex)
                  End Sub)
     End Sub
 
@@ -72,6 +77,11 @@ Public Class EditorTests
                      Assert.Same(m.ListView.Groups(1), row.Group)
                      m.Save_0.PerformClick()
                      Assert.Equal(iKantai(3).v, Game.Record(0, 14528 + 3 * 24, 24))
+                     ' Entries stored as another value load back into the entries they came from.
+                     f.Cbo_Teitoku.SelectedIndex = 235
+                     f.Func_Apply.PerformClick()
+                     f.Func_Undo.PerformClick()
+                     Assert.Equal(New Integer() {235, 97}, New Integer() {f.Cbo_Teitoku.SelectedIndex, f.Cbo_Honkyochi.SelectedIndex})
                  End Sub)
     End Sub
 
@@ -130,6 +140,7 @@ Public Class EditorTests
                      Assert.False(f.Num_Kouka.Enabled)
                      f.Num_Nedan.Value = 5555
                      f.Cbo_Umi.SelectedIndex = 7
+                     f.Cbo_Uriba.SelectedIndex = 97
                      f.Chk_Youjou.Checked = False
                      f.Dom_Shurui.SelectedIndex = 2
                      f.Func_Apply.PerformClick()
@@ -140,6 +151,9 @@ Public Class EditorTests
                      Assert.Same(m.ListView.Groups(0), row.Group)
                      m.Save_0.PerformClick()
                      Assert.Equal(iAitemu(4).v, Game.Record(0, 16184 + 4 * 24, 24))
+                     ' Entries stored as another value load back into the entries they came from.
+                     f.Func_Undo.PerformClick()
+                     Assert.Equal(New Integer() {97, 7}, New Integer() {f.Cbo_Uriba.SelectedIndex, f.Cbo_Umi.SelectedIndex})
                  End Sub)
     End Sub
 
@@ -167,6 +181,8 @@ Public Class EditorTests
                      f.Cbo_Oyaseiryoku.SelectedIndex = 2
                      Assert.Equal(26, tmpSeiryoku.头领势力)
                      f.Cbo_Kankei5.SelectedIndex = 2
+                     f.Cbo_Sousui.SelectedIndex = 235
+                     f.Cbo_Honkyochi.SelectedIndex = 97
                      f.Num_Yuukou5.Value = 77
                      f.Func_Apply.PerformClick()
                      Assert.Equal(777777, iSeiryoku(2).金币)
@@ -176,6 +192,9 @@ Public Class EditorTests
                      Assert.Equal("77", m.ListView.Items("5").SubItems(2 + 42).Text)
                      m.Save_0.PerformClick()
                      Assert.Equal(iSeiryoku(5).v, Game.Record(0, 43384 + 5 * 80, 80))
+                     ' Entries stored as another value load back into the entries they came from.
+                     f.Func_Undo.PerformClick()
+                     Assert.Equal(New Integer() {235, 97}, New Integer() {f.Cbo_Sousui.SelectedIndex, f.Cbo_Honkyochi.SelectedIndex})
                  End Sub)
     End Sub
 
