@@ -146,7 +146,7 @@ Partial Friend Class fSeiryoku
     End Sub
 #End Region
 
-#Region "unchanged"
+#Region " 编集 "
 
     ''' <summary>
     ''' The handlers in this region run only while Tag is 0 and write the edit into tmpSeiryoku.
