@@ -2,8 +2,6 @@ Option Explicit On
 Imports System.IO
 Friend Class Main
 
-    Private bit, bt As Integer
-
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim gamepathtxt As String = My.Application.Info.DirectoryPath & "\" & "gamepath.txt"
         ' Creates the file empty on first run so the read below does not fail.
@@ -46,9 +44,9 @@ Friend Class Main
 
     Private Sub Load_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Load_0.Click, Load_1.Click
         ' Menu position picks the file: item 0 reads World0.dll and item 1 reads World1.dll.
-        Dim bt As Integer = Tool_Load.DropDownItems.IndexOf(sender)
+        Dim worldno As Integer = Tool_Load.DropDownItems.IndexOf(sender)
 
-        Dim world_b() As Byte = File.ReadAllBytes(gamepath & "\" & "World" & bt & ".dll")
+        Dim world_b() As Byte = File.ReadAllBytes(gamepath & "\" & "World" & worldno & ".dll")
 
         ' A file of exactly 27648 bytes is the incompatible layout named in the message. It is
         ' rejected before Tag or any record changes, so a scenario already loaded stays in place.
@@ -59,7 +57,7 @@ Friend Class Main
 
         ' Tag remembers which file is loaded. Save_Click writes back to it, and setgrp uses it to
         ' swap the lead-character groups.
-        Tool_Load.Tag = bt
+        Tool_Load.Tag = worldno
 
         Select Case Tool_Load.Tag
             Case 0
@@ -76,9 +74,9 @@ Friend Class Main
         world = New BinaryReader(New MemoryStream(world_b))
 
         ' Indices 0–234 give 235 characters. setitem, setgrp and Save_Click use the same bound.
-        For bit As Integer = 0 To 234
-            iKoukaishi(bit) = New cKoukaishi(bit, world)
-        Next bit
+        For i As Integer = 0 To 234
+            iKoukaishi(i) = New cKoukaishi(i, world)
+        Next i
 
         ' Fleet names also fill the fleet window's combo box, so entry i names fleet i. Clearing
         ' first keeps a reload from appending a second copy.
@@ -87,26 +85,26 @@ Friend Class Main
 
             Dim ks(68) As String
 
-            For bit As Integer = 0 To 68
-                iKantai(bit) = New cKantai(bit, world)
-                ks(bit) = iKantai(bit).名称s
-            Next bit
+            For i As Integer = 0 To 68
+                iKantai(i) = New cKantai(i, world)
+                ks(i) = iKantai(i).名称s
+            Next i
 
             ' Adding all names in one call fills the combo box in index order.
             .AddRange(ks)
         End With
 
-        For bit As Integer = 0 To 207
-            iAitemu(bit) = New cAitemu(bit, world)
-        Next bit
+        For i As Integer = 0 To 207
+            iAitemu(i) = New cAitemu(i, world)
+        Next i
 
-        For bit As Integer = 0 To 96
-            iMachi(bit) = New cMachi(bit, world)
-        Next bit
+        For i As Integer = 0 To 96
+            iMachi(i) = New cMachi(i, world)
+        Next i
 
-        For bit As Integer = 0 To 24
-            iSeiryoku(bit) = New cSeiryoku(bit, world)
-        Next bit
+        For i As Integer = 0 To 24
+            iSeiryoku(i) = New cSeiryoku(i, world)
+        Next i
 
         ' Saving and the views are enabled only once a scenario is loaded. Until then the records
         ' are empty.
@@ -152,25 +150,25 @@ Friend Class Main
 
         ' Records are written in the same order and with the same index bounds as they were built
         ' in Load_Click. The five loops here and there must change together.
-        For bit As Integer = 0 To 234
-            iKoukaishi(bit).Output(wr)
-        Next bit
+        For i As Integer = 0 To 234
+            iKoukaishi(i).Output(wr)
+        Next i
 
-        For bit As Integer = 0 To 68
-            iKantai(bit).Output(wr)
-        Next bit
+        For i As Integer = 0 To 68
+            iKantai(i).Output(wr)
+        Next i
 
-        For bit As Integer = 0 To 207
-            iAitemu(bit).Output(wr)
-        Next bit
+        For i As Integer = 0 To 207
+            iAitemu(i).Output(wr)
+        Next i
 
-        For bit As Integer = 0 To 96
-            iMachi(bit).Output(wr)
-        Next bit
+        For i As Integer = 0 To 96
+            iMachi(i).Output(wr)
+        Next i
 
-        For bit As Integer = 0 To 24
-            iSeiryoku(bit).Output(wr)
-        Next bit
+        For i As Integer = 0 To 24
+            iSeiryoku(i).Output(wr)
+        Next i
 
         ' Rewind after the writes so the whole buffer, header to end, is read back for saving.
         world.BaseStream.Position = 0L
@@ -225,15 +223,15 @@ Friend Class Main
         TabBar.SelectedIndex = TabBar.Tag
         setcolwidth()
 
-        Dim bit As Integer = 0
+        Dim i As Integer = 0
         With ListView
             ' Finds the first item, in Items order, that belongs to group 0, and selects it. Group
-            ' 0 must hold at least one item, or bit runs past the end of Items.
-            While Not .Groups.Item(0).Items.Contains(.Items.Item(bit))
-                bit += 1
+            ' 0 must hold at least one item, or i runs past the end of Items.
+            While Not .Groups.Item(0).Items.Contains(.Items.Item(i))
+                i += 1
             End While
-            .Items.Item(bit).Selected = True
-            .Items.Item(bit).Focused = True
+            .Items.Item(i).Selected = True
+            .Items.Item(i).Focused = True
         End With
 
         fKoukaishi.WindowState = FormWindowState.Normal
@@ -260,13 +258,13 @@ Friend Class Main
         TabBar.SelectedIndex = TabBar.Tag
         setcolwidth()
 
-        Dim bit As Integer = 0
+        Dim i As Integer = 0
         With ListView
-            While Not .Groups.Item(0).Items.Contains(.Items.Item(bit))
-                bit += 1
+            While Not .Groups.Item(0).Items.Contains(.Items.Item(i))
+                i += 1
             End While
-            .Items.Item(bit).Selected = True
-            .Items.Item(bit).Focused = True
+            .Items.Item(i).Selected = True
+            .Items.Item(i).Focused = True
         End With
 
         fKantai.WindowState = FormWindowState.Normal
@@ -293,13 +291,13 @@ Friend Class Main
         TabBar.SelectedIndex = TabBar.Tag
         setcolwidth()
 
-        Dim bit As Integer = 0
+        Dim i As Integer = 0
         With ListView
-            While Not .Groups.Item(0).Items.Contains(.Items.Item(bit))
-                bit += 1
+            While Not .Groups.Item(0).Items.Contains(.Items.Item(i))
+                i += 1
             End While
-            .Items.Item(bit).Selected = True
-            .Items.Item(bit).Focused = True
+            .Items.Item(i).Selected = True
+            .Items.Item(i).Focused = True
         End With
 
         fAitemu.WindowState = FormWindowState.Normal
@@ -326,13 +324,13 @@ Friend Class Main
         TabBar.SelectedIndex = TabBar.Tag
         setcolwidth()
 
-        Dim bit As Integer = 0
+        Dim i As Integer = 0
         With ListView
-            While Not .Groups.Item(0).Items.Contains(.Items.Item(bit))
-                bit += 1
+            While Not .Groups.Item(0).Items.Contains(.Items.Item(i))
+                i += 1
             End While
-            .Items.Item(bit).Selected = True
-            .Items.Item(bit).Focused = True
+            .Items.Item(i).Selected = True
+            .Items.Item(i).Focused = True
         End With
 
 
@@ -360,13 +358,13 @@ Friend Class Main
         TabBar.SelectedIndex = TabBar.Tag
         setcolwidth()
 
-        Dim bit As Integer = 0
+        Dim i As Integer = 0
         With ListView
-            While Not .Groups.Item(0).Items.Contains(.Items.Item(bit))
-                bit += 1
+            While Not .Groups.Item(0).Items.Contains(.Items.Item(i))
+                i += 1
             End While
-            .Items.Item(bit).Selected = True
-            .Items.Item(bit).Focused = True
+            .Items.Item(i).Selected = True
+            .Items.Item(i).Focused = True
         End With
 
     End Sub
@@ -384,45 +382,45 @@ Friend Class Main
                     Dim t(2) As TabPage
                     Dim s() As String = {"航海士", "能力", "技能"}
 
-                    For bit As Integer = 0 To 2
-                        t(bit) = New TabPage(s(bit))
-                    Next bit
+                    For i As Integer = 0 To 2
+                        t(i) = New TabPage(s(i))
+                    Next i
 
                     .AddRange(t)
                 Case 1
                     Dim t(2) As TabPage
                     Dim s() As String = {"舰队", "队列", "坐标"}
 
-                    For bit As Integer = 0 To 2
-                        t(bit) = New TabPage(s(bit))
-                    Next bit
+                    For i As Integer = 0 To 2
+                        t(i) = New TabPage(s(i))
+                    Next i
 
                     .AddRange(t)
                 Case 2
                     Dim t(2) As TabPage
                     Dim s() As String = {"宝物", "效果", "坐标"}
 
-                    For bit As Integer = 0 To 2
-                        t(bit) = New TabPage(s(bit))
-                    Next bit
+                    For i As Integer = 0 To 2
+                        t(i) = New TabPage(s(i))
+                    Next i
 
                     .AddRange(t)
                 Case 3
                     Dim t(8) As TabPage
                     Dim s() As String = {"港口", "签约", "特产1", "特产2", "特产3", "特产4", "特产5", "建筑", "坐标"}
 
-                    For bit As Integer = 0 To 8
-                        t(bit) = New TabPage(s(bit))
-                    Next bit
+                    For i As Integer = 0 To 8
+                        t(i) = New TabPage(s(i))
+                    Next i
 
                     .AddRange(t)
                 Case 4
                     Dim t(4) As TabPage
                     Dim s() As String = {"势力", "势力范围", "势力值", "关系", "友好度"}
 
-                    For bit As Integer = 0 To 4
-                        t(bit) = New TabPage(s(bit))
-                    Next bit
+                    For i As Integer = 0 To 4
+                        t(i) = New TabPage(s(i))
+                    Next i
 
                     .AddRange(t)
             End Select
@@ -442,67 +440,67 @@ Friend Class Main
                     Dim columnh(24) As ColumnHeader
                     Dim columns() As String = {"编号", "航海士", "势力", "担当", "头像", "偏移", "等级", "经验值", "体力", "敏捷", "魅力", "智力", "精神", "运气", "生命", "统率", "驾驶", "测量", "会计", "剑术", "命中", "说服", "谋略", "观察", ""}
 
-                    For bit As Integer = 0 To 24
-                        columnh(bit) = New ColumnHeader()
-                        With columnh(bit)
+                    For i As Integer = 0 To 24
+                        columnh(i) = New ColumnHeader()
+                        With columnh(i)
                             ' Right-aligns the index and the numeric columns 4–23, from portrait
                             ' through observation.
-                            If bit = 0 OrElse (bit >= 4 AndAlso bit <= 23) Then .TextAlign = HorizontalAlignment.Right
-                            .Text = columns(bit)
+                            If i = 0 OrElse (i >= 4 AndAlso i <= 23) Then .TextAlign = HorizontalAlignment.Right
+                            .Text = columns(i)
                             .Width = 0
                         End With
-                    Next bit
+                    Next i
 
                     .Columns.AddRange(columnh)
                 Case 1
                     Dim columnh(13) As ColumnHeader
                     Dim columns() As String = {"编号", "舰队", "提督", "势力", "旗舰", "二号舰", "三号舰", "四号舰", "五号舰", "根据地", "出海", "纬度", "经度", ""}
 
-                    For bit As Integer = 0 To 13
-                        columnh(bit) = New ColumnHeader()
-                        With columnh(bit)
-                            If bit = 0 Then .TextAlign = HorizontalAlignment.Right
-                            .Text = columns(bit)
+                    For i As Integer = 0 To 13
+                        columnh(i) = New ColumnHeader()
+                        With columnh(i)
+                            If i = 0 Then .TextAlign = HorizontalAlignment.Right
+                            .Text = columns(i)
                             .Width = 0
                         End With
-                    Next bit
+                    Next i
 
                     .Columns.AddRange(columnh)
                 Case 2
                     Dim columnh(13) As ColumnHeader
                     Dim columns() As String = {"编号", "宝物", "种类", "价格", "卖场", "相关职务", "对应技能", "效果值", "登场", "情报入手", "海域", "纬度", "经度", ""}
 
-                    For bit As Integer = 0 To 13
-                        columnh(bit) = New ColumnHeader()
-                        With columnh(bit)
-                            Select Case bit
+                    For i As Integer = 0 To 13
+                        columnh(i) = New ColumnHeader()
+                        With columnh(i)
+                            Select Case i
                                 Case 0, 3, 7
                                     .TextAlign = HorizontalAlignment.Right
                             End Select
-                            .Text = columns(bit)
+                            .Text = columns(i)
                             .Width = 0
                         End With
-                    Next bit
+                    Next i
 
                     .Columns.AddRange(columnh)
                 Case 3
                     Dim columnh(50) As ColumnHeader
                     Dim columns() As String = {"编号", "港口", "类型", "文化圈", "开放", "发展度", "武装度", "势力1", "占有率", "势力2", "占有率", "势力3", "占有率", "特产1", "出产", "上市难度", "基础价格", "丰度", "特产2", "出产", "上市难度", "基础价格", "丰度", "特产3", "出产", "上市难度", "基础价格", "丰度", "特产4", "出产", "上市难度", "基础价格", "丰度", "特产5", "出产", "上市难度", "基础价格", "丰度", "市政厅", "酒馆", "交易所", "同业公会", "旅馆", "广场", "造船厂", "遗迹", "开放", "纬度", "经度", "出港方位", ""}
 
-                    For bit As Integer = 0 To 50
-                        columnh(bit) = New ColumnHeader()
-                        With columnh(bit)
-                            Select Case bit
+                    For i As Integer = 0 To 50
+                        columnh(i) = New ColumnHeader()
+                        With columnh(i)
+                            Select Case i
                                 ' Right-aligns the index and the numeric columns. These are the
                                 ' stats, the share columns and, for each specialty, its last three
                                 ' values.
                                 Case 0, 5, 6, 8, 10, 12, 15, 16, 17, 20, 21, 22, 25, 26, 27, 30, 31, 32, 35, 36, 37
                                     .TextAlign = HorizontalAlignment.Right
                             End Select
-                            .Text = columns(bit)
+                            .Text = columns(i)
                             .Width = 0
                         End With
-                    Next bit
+                    Next i
 
                     .Columns.AddRange(columnh)
                 Case 4
@@ -513,24 +511,24 @@ Friend Class Main
                     ReDim Preserve columns(67)
 
                     ' The 25 factions match the range of indices 0–24 used for faction records.
-                    For bit As Integer = 0 To 24
-                        columns(bit + 17) = sSeiryoku(bit)
-                        columns(bit + 42) = sSeiryoku(bit)
-                    Next bit
+                    For i As Integer = 0 To 24
+                        columns(i + 17) = sSeiryoku(i)
+                        columns(i + 42) = sSeiryoku(i)
+                    Next i
 
-                    For bit As Integer = 0 To 67
-                        columnh(bit) = New ColumnHeader()
-                        With columnh(bit)
-                            Select Case bit
+                    For i As Integer = 0 To 67
+                        columnh(i) = New ColumnHeader()
+                        With columnh(i)
+                            Select Case i
                                 ' Right-aligns the numeric columns: index, gold, the strength
                                 ' values and all 25 friendship values.
                                 Case 0, 4, 9 To 16, 42 To 66
                                     .TextAlign = HorizontalAlignment.Right
                             End Select
-                            .Text = columns(bit)
+                            .Text = columns(i)
                             .Width = 0
                         End With
-                    Next bit
+                    Next i
 
                     .Columns.AddRange(columnh)
             End Select
@@ -549,9 +547,9 @@ Friend Class Main
                 Case 0
                     Dim kt(234) As ListViewItem
 
-                    For bit As Integer = 0 To 234
-                        With iKoukaishi(bit)
-                            kt(bit) = New ListViewItem(New String() {bit,
+                    For i As Integer = 0 To 234
+                        With iKoukaishi(i)
+                            kt(i) = New ListViewItem(New String() {i,
                                                                      .姓名s,
                                                                      .势力s,
                                                                      .担当s,
@@ -578,49 +576,49 @@ Friend Class Main
                         End With
                         ' Name stores the record index so the record can be looked up after
                         ' sorting.
-                        kt(bit).Name = bit
-                    Next bit
+                        kt(i).Name = i
+                    Next i
 
                     .Items.AddRange(kt)
                 Case 1
                     Dim kt(68) As ListViewItem
 
-                    For bit As Integer = 0 To 68
-                        With iKantai(bit)
-                            kt(bit) = New ListViewItem(New String() {bit, .名称s, .提督s, .势力s, .旗舰s, .二号舰s, .三号舰s, .四号舰s, .五号舰s, .根据地s, .出海s, .纬度s, .经度s})
+                    For i As Integer = 0 To 68
+                        With iKantai(i)
+                            kt(i) = New ListViewItem(New String() {i, .名称s, .提督s, .势力s, .旗舰s, .二号舰s, .三号舰s, .四号舰s, .五号舰s, .根据地s, .出海s, .纬度s, .经度s})
                         End With
-                        kt(bit).Name = bit
-                    Next bit
+                        kt(i).Name = i
+                    Next i
 
                     .Items.AddRange(kt)
                 Case 2
                     Dim kt(207) As ListViewItem
 
-                    For bit As Integer = 0 To 207
-                        With iAitemu(bit)
-                            kt(bit) = New ListViewItem(New String() {bit, .名称s, .种类s, .价格, .卖场s, .相关职务s, .对应技能s, .效果值s, .登场s, .情报入手s, .海域s, .纬度s, .经度s})
+                    For i As Integer = 0 To 207
+                        With iAitemu(i)
+                            kt(i) = New ListViewItem(New String() {i, .名称s, .种类s, .价格, .卖场s, .相关职务s, .对应技能s, .效果值s, .登场s, .情报入手s, .海域s, .纬度s, .经度s})
                         End With
-                        kt(bit).Name = bit
-                    Next bit
+                        kt(i).Name = i
+                    Next i
 
                     .Items.AddRange(kt)
                 Case 3
                     Dim kt(96) As ListViewItem
 
-                    For bit As Integer = 0 To 96
-                        With iMachi(bit)
-                            kt(bit) = New ListViewItem(New String() {bit, .名称s, .类型s, .文化圈s, .开放s, .发展度, .武装度, .势力1s, .占有率1s, .势力2s, .占有率2s, .势力3s, .占有率3s, .特产1s, .出产1s, .上市难度1, .基础价格1, .丰度1, .特产2s, .出产2s, .上市难度2, .基础价格2, .丰度2, .特产3s, .出产3s, .上市难度3, .基础价格3, .丰度3, .特产4s, .出产4s, .上市难度4, .基础价格4, .丰度4, .特产5s, .出产5s, .上市难度5, .基础价格5, .丰度5, .市政厅s, .酒馆s, .交易所s, .同业公会s, .旅馆s, .广场s, .造船厂s, .遗迹名s, .遗迹开放s, .纬度1s, .经度1s, .出港方位s})
+                    For i As Integer = 0 To 96
+                        With iMachi(i)
+                            kt(i) = New ListViewItem(New String() {i, .名称s, .类型s, .文化圈s, .开放s, .发展度, .武装度, .势力1s, .占有率1s, .势力2s, .占有率2s, .势力3s, .占有率3s, .特产1s, .出产1s, .上市难度1, .基础价格1, .丰度1, .特产2s, .出产2s, .上市难度2, .基础价格2, .丰度2, .特产3s, .出产3s, .上市难度3, .基础价格3, .丰度3, .特产4s, .出产4s, .上市难度4, .基础价格4, .丰度4, .特产5s, .出产5s, .上市难度5, .基础价格5, .丰度5, .市政厅s, .酒馆s, .交易所s, .同业公会s, .旅馆s, .广场s, .造船厂s, .遗迹名s, .遗迹开放s, .纬度1s, .经度1s, .出港方位s})
                         End With
-                        kt(bit).Name = bit
-                    Next bit
+                        kt(i).Name = i
+                    Next i
 
                     .Items.AddRange(kt)
                 Case 4
                     Dim kt(24) As ListViewItem
 
-                    For bit As Integer = 0 To 24
-                        With iSeiryoku(bit)
-                            kt(bit) = New ListViewItem(New String() {bit,
+                    For i As Integer = 0 To 24
+                        With iSeiryoku(i)
+                            kt(i) = New ListViewItem(New String() {i,
                                                                      .名称s, .总司令s, .根据地s, .金币, .头领势力s, .航海士, .舰队, .签约港,
                                                                      .综合势力值, .北海势力, .地中海势力, .非洲势力, .印度洋势力, .东南亚势力, .东亚势力, .新大陆势力,
                                                                      .关系0s,
@@ -674,8 +672,8 @@ Friend Class Main
                                                                      .友好度23,
                                                                      .友好度24})
                         End With
-                        kt(bit).Name = bit
-                    Next bit
+                        kt(i).Name = i
+                    Next i
 
                     .Items.AddRange(kt)
             End Select
@@ -696,9 +694,9 @@ Friend Class Main
                     Dim g(3) As ListViewGroup
                     Dim k() As String = {"主角", "电脑", "酒吧女", "大众脸"}
 
-                    For bit As Integer = 0 To 3
-                        g(bit) = New ListViewGroup(k(bit))
-                    Next bit
+                    For i As Integer = 0 To 3
+                        g(i) = New ListViewGroup(k(i))
+                    Next i
 
                     .Groups.AddRange(g)
 
@@ -739,9 +737,9 @@ Friend Class Main
                     Dim g(1) As ListViewGroup
                     Dim k() As String = {"登场", "不登场"}
 
-                    For bit As Integer = 0 To 1
-                        g(bit) = New ListViewGroup(k(bit))
-                    Next bit
+                    For i As Integer = 0 To 1
+                        g(i) = New ListViewGroup(k(i))
+                    Next i
 
                     .Groups.AddRange(g)
 
@@ -761,9 +759,9 @@ Friend Class Main
                     Dim g(5) As ListViewGroup
                     Dim k() As String = {"武器", "防具", "装备品", "航海用具", "其他", "地图和证"}
 
-                    For bit As Integer = 0 To 5
-                        g(bit) = New ListViewGroup(k(bit))
-                    Next bit
+                    For i As Integer = 0 To 5
+                        g(i) = New ListViewGroup(k(i))
+                    Next i
 
                     .Groups.AddRange(g)
 
@@ -789,9 +787,9 @@ Friend Class Main
                     Dim g(6) As ListViewGroup
                     Dim k() As String = {"北海", "地中海", "非洲", "印度洋", "东南亚", "东亚", "新大陆"}
 
-                    For bit As Integer = 0 To 6
-                        g(bit) = New ListViewGroup(k(bit))
-                    Next bit
+                    For i As Integer = 0 To 6
+                        g(i) = New ListViewGroup(k(i))
+                    Next i
 
                     .Groups.AddRange(g)
 
@@ -822,9 +820,9 @@ Friend Class Main
                     Dim g(1) As ListViewGroup
                     Dim k() As String = {"登场", "解散"}
 
-                    For bit As Integer = 0 To 1
-                        g(bit) = New ListViewGroup(k(bit))
-                    Next bit
+                    For i As Integer = 0 To 1
+                        g(i) = New ListViewGroup(k(i))
+                    Next i
 
                     .Groups.AddRange(g)
 
@@ -1153,33 +1151,33 @@ Friend Class Main
     End Sub
 
     Sub getbmpkourozu()
-        Dim world_b() As Byte = File.ReadAllBytes(gamepath & "\" & "RouteMap.dk4")
-        Dim br As BinaryReader = New BinaryReader(New MemoryStream(world_b))
-        For bit As Integer = 0 To 7
-            bKourozu(bit) = New cILNK(bit, br)
-        Next bit
+        Dim dk4_b() As Byte = File.ReadAllBytes(gamepath & "\" & "RouteMap.dk4")
+        Dim br As BinaryReader = New BinaryReader(New MemoryStream(dk4_b))
+        For i As Integer = 0 To 7
+            bKourozu(i) = New cILNK(i, br)
+        Next i
 
         ' The reader is closed here, so the image classes must not keep it for later reads.
         br.Close()
     End Sub
 
     Sub getbmpkoukaishi()
-        Dim world_b() As Byte = File.ReadAllBytes(gamepath & "\" & "bustup.dk4")
-        Dim br As BinaryReader = New BinaryReader(New MemoryStream(world_b))
-        For bit As Integer = 0 To 210
-            bKoukaishi(bit) = New cLs12BMP(bit, br)
-        Next bit
+        Dim dk4_b() As Byte = File.ReadAllBytes(gamepath & "\" & "bustup.dk4")
+        Dim br As BinaryReader = New BinaryReader(New MemoryStream(dk4_b))
+        For i As Integer = 0 To 210
+            bKoukaishi(i) = New cLs12BMP(i, br)
+        Next i
 
         br.Close()
     End Sub
 
     Sub getbmpaitemu()
-        Dim world_b() As Byte = File.ReadAllBytes(gamepath & "\" & "item56.dk4")
-        Dim br As BinaryReader = New BinaryReader(New MemoryStream(world_b))
-        For bit As Integer = 0 To 207
+        Dim dk4_b() As Byte = File.ReadAllBytes(gamepath & "\" & "item56.dk4")
+        Dim br As BinaryReader = New BinaryReader(New MemoryStream(dk4_b))
+        For i As Integer = 0 To 207
             ' The 208 item pictures match the 208 item records, indices 0–207.
-            bAitemu(bit) = New cLs12PB(bit, br)
-        Next bit
+            bAitemu(i) = New cLs12PB(i, br)
+        Next i
 
         br.Close()
     End Sub
