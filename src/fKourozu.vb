@@ -121,7 +121,7 @@ Friend Class fKourozu
     Private Sub Item_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Item.MouseDown
         ' Keeps the grab point so the marker moves with the cursor, not by its corner.
         If Item.Enabled Then
-            p = e.Location
+            grabpoint = e.Location
             Item.Tag = 1
         End If
     End Sub
@@ -129,7 +129,7 @@ Friend Class fKourozu
     Private Sub Item_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Item.MouseMove
         ' The marker moves only while Tag is 1. MouseUp sets it back to 0.
         If Item.Tag = 1 Then
-            Item.Location = New Point(Item.Left - p.X + e.X, Item.Top - p.Y + e.Y)
+            Item.Location = New Point(Item.Left - grabpoint.X + e.X, Item.Top - grabpoint.Y + e.Y)
             ' Coordinates are recomputed before drawing so that the label shows the new position.
             getitempos()
             Pic_Kourozu.Refresh()

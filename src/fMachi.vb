@@ -131,13 +131,13 @@ Friend Class fMachi
 
 #Region " 出港方位 "
     Private Sub Item_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Item.MouseDown
-        p = e.Location
+        grabpoint = e.Location
         Item.Tag = 1
     End Sub
 
     Private Sub Item_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Item.MouseMove
         If Item.Tag = 1 Then
-            Item.Location = New Point(Item.Left - p.X + e.X, Item.Top - p.Y + e.Y)
+            Item.Location = New Point(Item.Left - grabpoint.X + e.X, Item.Top - grabpoint.Y + e.Y)
             With tmpMachi
                 .经度偏移 = Item.Left - 7
                 .纬度偏移 = Item.Top - 7

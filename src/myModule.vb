@@ -1,9 +1,9 @@
 Module myModule
     Public gamepath As String 'DK4安装路径
-    Public world As System.IO.BinaryReader 'world.xls数据文件
+    Public world As System.IO.BinaryReader 'World0.dll或World1.dll数据文件
 
     Public view As Integer '当前显示的scen
-    Public p As Drawing.Point 'EZ索引
+    Public grabpoint As Drawing.Point '拖动标记时按下的位置
 
     'USER数据
     Public bKourozu(7) As cILNK '航线（2 Kb）
