@@ -189,7 +189,7 @@ Friend Class fKantai
         sender.selectedindex = e.Data.GetData(Type.GetType("System.Int32"))
     End Sub
 
-    Private Sub Pan_Tairetsu_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles Cbo_Kikan.SelectedIndexChanged, Cbo_Nibankan.SelectedIndexChanged, Cbo_Sanbankan.SelectedIndexChanged, Cbo_Yobankan.SelectedIndexChanged, Cbo_Gobankan.SelectedIndexChanged
+    Private Sub Panel_Tairetsu_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles Cbo_Kikan.SelectedIndexChanged, Cbo_Nibankan.SelectedIndexChanged, Cbo_Sanbankan.SelectedIndexChanged, Cbo_Yobankan.SelectedIndexChanged, Cbo_Gobankan.SelectedIndexChanged
         If Me.Tag = 0 Then
             With tmpKantai
                 ' All five slots are read back on any change, whichever box raised the event.
