@@ -561,44 +561,44 @@ Class cLs12PB
 	End Sub
 	Public Sub getpb()
 		Dim s() As Byte
-		Dim width As UShort = BitConverter.ToUInt16(dest, 2)
-		' linebyte is where pixel data starts in dest: a 12-byte header, then width RGB triples.
-		Dim linebyte As UShort = width * 3 + 12
-		Dim datastart As UShort = width * 4 + 54
-		Dim height As Integer = BitConverter.ToInt32(dest, 4)
-		' BMP rows are padded to a multiple of 4 bytes. For example, height 10 gives a stride of
+		Dim colors As UShort = BitConverter.ToUInt16(dest, 2)
+		' linebyte is where pixel data starts in dest: a 12-byte header, then the RGB palette.
+		Dim linebyte As UShort = colors * 3 + 12
+		Dim datastart As UShort = colors * 4 + 54
+		Dim width As Integer = BitConverter.ToInt32(dest, 4)
+		' BMP rows are padded to a multiple of 4 bytes. For example, width 10 gives a stride of
 		' 12.
-		Dim h As Integer = If(height Mod 4 = 0, height, (height \ 4 + 1) * 4)
-		Dim line As Integer = BitConverter.ToInt32(dest, 8)
-		Dim datalen As Integer = height * line
-		Dim h_datalen As Integer = h * line
-		Dim bmplen As Integer = h_datalen + datastart
+		Dim stride As Integer = If(width Mod 4 = 0, width, (width \ 4 + 1) * 4)
+		Dim height As Integer = BitConverter.ToInt32(dest, 8)
+		Dim datalen As Integer = width * height
+		Dim stride_datalen As Integer = stride * height
+		Dim bmplen As Integer = stride_datalen + datastart
 		ReDim pb(bmplen - 1)
 		For i As Integer = 0 To 53
 			pb(i) = head(i)
 		Next
 		For i As Integer = 0 To 3
-			' Writes little-endian bytes into the header: file size at 2, pixel width at 18
-			' (height), pixel height at 22 (line), and image size at 34.
+			' Writes little-endian bytes into the header: file size at 2, pixel width at 18,
+			' pixel height at 22, and image size at 34.
 			pb(i + 2) = (bmplen Mod (256 ^ (i + 1))) \ (256 ^ i)
-			pb(i + 18) = (height Mod (256 ^ (i + 1))) \ (256 ^ i)
-			pb(i + 22) = (line Mod (256 ^ (i + 1))) \ (256 ^ i)
+			pb(i + 18) = (width Mod (256 ^ (i + 1))) \ (256 ^ i)
+			pb(i + 22) = (height Mod (256 ^ (i + 1))) \ (256 ^ i)
 			pb(i + 34) = (datalen Mod (256 ^ (i + 1))) \ (256 ^ i)
 		Next
 		s = BitConverter.GetBytes(datastart)
 		pb(10) = s(0)
 		pb(11) = s(1)
-		For j As Integer = 0 To width - 1
+		For j As Integer = 0 To colors - 1
 			' Source triples are RGB. BMP palette entries are BGR plus a zero reserved byte.
 			pb(j * 4 + 54) = dest(j * 3 + 14)
 			pb(j * 4 + 55) = dest(j * 3 + 13)
 			pb(j * 4 + 56) = dest(j * 3 + 12)
 			pb(j * 4 + 57) = 0
 		Next
-		For i As Integer = 0 To line - 1
-			For j As Integer = 0 To height - 1
+		For i As Integer = 0 To height - 1
+			For j As Integer = 0 To width - 1
 				' Rows are written in reverse order because BMP stores the bottom row first.
-				pb(i * h + j + datastart) = dest((line - 1 - i) * height + j + linebyte)
+				pb(i * stride + j + datastart) = dest((height - 1 - i) * width + j + linebyte)
 			Next
 		Next
 	End Sub
